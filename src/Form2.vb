@@ -23,26 +23,26 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim foo As Single
+        Dim Zaehne As Single
         ' Filling only when empty keeps the lists from doubling if Load runs again on the same
         ' instance. Motor pinions run from 7 to 20, axle gears from 23 to 50.
         If cmbMot1.Items.Count = 0 Then
-            foo = 7
+            Zaehne = 7
             Do
-                cmbMot1.Items.Add(foo.ToString)
-                cmbMot2.Items.Add(foo.ToString)
-                cmbMot3.Items.Add(foo.ToString)
-                cmbMot4.Items.Add(foo.ToString)
-                foo = foo + 1
-            Loop Until foo > 20
-            foo = 23
+                cmbMot1.Items.Add(Zaehne.ToString)
+                cmbMot2.Items.Add(Zaehne.ToString)
+                cmbMot3.Items.Add(Zaehne.ToString)
+                cmbMot4.Items.Add(Zaehne.ToString)
+                Zaehne = Zaehne + 1
+            Loop Until Zaehne > 20
+            Zaehne = 23
             Do
-                cmbAchse1.Items.Add(foo.ToString)
-                cmbAchse2.Items.Add(foo.ToString)
-                cmbAchse3.Items.Add(foo.ToString)
-                cmbAchse4.Items.Add(foo.ToString)
-                foo = foo + 1
-            Loop Until foo > 50
+                cmbAchse1.Items.Add(Zaehne.ToString)
+                cmbAchse2.Items.Add(Zaehne.ToString)
+                cmbAchse3.Items.Add(Zaehne.ToString)
+                cmbAchse4.Items.Add(Zaehne.ToString)
+                Zaehne = Zaehne + 1
+            Loop Until Zaehne > 50
 
 
         End If
